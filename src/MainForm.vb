@@ -25,7 +25,7 @@ Partial Public Class MainForm
     End Function
 
     'This will get the Main App's Path then look for the assembly called UAC Test Elevated
-    Private Sub ElevatePrivileges()
+    Private Async Sub ElevatePrivileges()
         Dim startInfo As New ProcessStartInfo
         startInfo.UseShellExecute = True
         startInfo.WorkingDirectory = Environment.CurrentDirectory
@@ -41,7 +41,9 @@ Partial Public Class MainForm
 
         Try
             Dim process1 As Process = Process.Start(startInfo)
-            process1.WaitForExit()
+            ' Wait off the UI thread, so that the form keeps repainting while the program runs.
+            Await Task.Run(Sub() process1.WaitForExit())
+            process1.Dispose()
         Catch
             MessageBox.Show("Failed to gain administator privileges")
         End Try
@@ -65,8 +67,12 @@ Partial Public Class MainForm
         Dim key As Microsoft.Win32.RegistryKey
 
         ' Opening HKLM for writing needs administrator rights.
-        key = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft", True)
-        key.SetValue("Test", "UAC Test")
+        Try
+            key = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft", True)
+            key.SetValue("Test", "UAC Test")
+        Catch ex As Security.SecurityException
+            MessageBox.Show("Failed to save to the Registry")
+        End Try
 
     End Sub
 End Class

@@ -3,18 +3,15 @@ Public Class ElevateTests
     Private ReadOnly folder As String = AppDomain.CurrentDomain.BaseDirectory
 
     <Fact>
-    Public Sub ElevateStartsTheElevatedProgramBesideTheExeAndWaitsUntilItEnds()
+    Public Sub ElevateStartsTheElevatedProgramBesideTheExeAndTheFormStaysResponsiveWhileItRuns()
         Using app As Process = Process.Start("mono", """" & Path.Combine(folder, "UACTestMainApp.exe") & """")
             Try
                 Dim main As String = Xdotool("search --sync --onlyvisible --name ^UAC$").Single()
                 'Elevate Privileges has the focus when the window opens.
                 Xdotool("key --window " & main & " space")
                 Dim box As String = Xdotool("search --sync --onlyvisible --name ""UAC Test Elevated""").Single()
-                'While the elevated program runs the click has not returned, so a second one waits.
+                'While the elevated program runs the form still takes a click, which starts it once more.
                 Xdotool("key --window " & main & " space")
-                Threading.Thread.Sleep(2000)
-                Assert.Equal({box}, Xdotool("search --onlyvisible --name ""UAC Test Elevated"""))
-                Xdotool("key --window " & box & " Return")
                 Dim second As String = Nothing
                 For i As Integer = 1 To 100
                     second = Xdotool("search --onlyvisible --name ""UAC Test Elevated""").FirstOrDefault(Function(w) w <> box)
@@ -22,6 +19,7 @@ Public Class ElevateTests
                     Threading.Thread.Sleep(200)
                 Next
                 Assert.NotNull(second)
+                Xdotool("key --window " & box & " Return")
                 Xdotool("key --window " & second & " Return")
             Finally
                 app.Kill()
