@@ -40,10 +40,10 @@ Partial Public Class MainForm
         startInfo.ErrorDialogParentHandle = Me.Handle
 
         Try
-            Dim process1 As Process = Process.Start(startInfo)
+            Dim elevatedProcess As Process = Process.Start(startInfo)
             ' Wait off the UI thread, so that the form keeps repainting while the program runs.
-            Await Task.Run(Sub() process1.WaitForExit())
-            process1.Dispose()
+            Await Task.Run(Sub() elevatedProcess.WaitForExit())
+            elevatedProcess.Dispose()
         Catch
             MessageBox.Show("Failed to gain administator privileges")
         End Try
@@ -54,7 +54,7 @@ Partial Public Class MainForm
         ' sending the message.
         button.FlatStyle = FlatStyle.System
         ' An lParam of 1 shows the shield; 0 would hide it.
-        Dim res As UInteger = Win32.SendMessage(button.Handle, BCM_SETSHIELD, 0, 1)
+        Win32.SendMessage(button.Handle, BCM_SETSHIELD, 0, 1)
     End Sub
 
     ''' <summary>
